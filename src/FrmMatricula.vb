@@ -221,9 +221,9 @@ Public Class FrmMatricula
         txtemail.Text = ""
         txttel.Text = ""
         txtdni.Text = ""
-        cmbdis.Text = ""
-        cmbest.Text = ""
-        cmbciclo.Text = ""
+        cmbdis.SelectedIndex = -1
+        cmbest.SelectedIndex = -1
+        cmbciclo.SelectedIndex = -1
         lstCurso.Items.Clear()
         LstLleva.Items.Clear()
         RTBoxObs.Text = ""
@@ -237,6 +237,11 @@ Public Class FrmMatricula
         ' Style 4 shows Yes/No buttons, and 6 is the Yes answer.
         If MsgBox("Usted Desea Eliminar a: '" & lstcodNomb.SelectedItem & "' de la Lista seleccionada?", 4) = 6 Then
 
+            ' The matrix row is found by code, since after a deletion the listing index and the
+            ' matrix row differ.
+            For j = 0 To 20
+                If M(j, 0) = Split(lstcodNomb.SelectedItem, " - ")(0) Then Exit For
+            Next
             lstcodNomb.Items.RemoveAt(Ind)
             LstDistrito.Items.RemoveAt(Ind)
             lstEstCiv.Items.RemoveAt(Ind)
@@ -246,7 +251,7 @@ Public Class FrmMatricula
             LstObs.Items.RemoveAt(Ind)
             ' Columns 0 to 14 cover every column that IngresarMatriz writes (0 to 13).
             For i = 0 To 14
-                M(Ind, i) = Nothing
+                M(j, i) = Nothing
             Next
             btneliminar.Enabled = False
             btnbuscar.Enabled = False
@@ -323,7 +328,7 @@ Public Class FrmMatricula
 
 
     Private Sub btnbuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbuscar.Click
-        Dim frm As New FrmFind
+        Dim frm As New FrmFind(M, lstcodNomb.SelectedItem)
         frm.Show()
 
     End Sub
