@@ -13,18 +13,16 @@ Public Class FrmFind
 
         'Add any initialization after the InitializeComponent() call
         Dim titulos() As String = {"Codigo", "Nombre", "Direccion", "Email", "Telefono", "Distrito", "DNI", "Estado Civil", "Sexo", "Turno", "Condicion", "Observacion", "Foto", "Ciclo"}
-        Dim i, j As Integer
-        For j = 0 To 20
-            If M(j, 0) = Split(codNomb, " - ")(0) Then
-                For i = 0 To 13
-                    lstDatos.Items.Add(titulos(i) & ": " & M(j, i))
-                Next
-                If M(j, 12) <> "" Then
-                    PICFoto.Image = Image.FromFile(M(j, 12))
-                End If
-                Exit For
+        Dim i As Integer
+        Dim j As Integer = FrmMatricula.BuscarFila(M, codNomb)
+        If j <= 20 Then
+            For i = 0 To 13
+                lstDatos.Items.Add(titulos(i) & ": " & M(j, i))
+            Next
+            If M(j, 12) <> "" Then
+                PICFoto.Image = Image.FromFile(M(j, 12))
             End If
-        Next
+        End If
     End Sub
 
 End Class

@@ -237,11 +237,8 @@ Public Class FrmMatricula
         ' Style 4 shows Yes/No buttons, and 6 is the Yes answer.
         If MsgBox("Usted Desea Eliminar a: '" & lstcodNomb.SelectedItem & "' de la Lista seleccionada?", 4) = 6 Then
 
-            ' The matrix row is found by code, since after a deletion the listing index and the
-            ' matrix row differ.
-            For j = 0 To 20
-                If M(j, 0) = Split(lstcodNomb.SelectedItem, " - ")(0) Then Exit For
-            Next
+            ' After a deletion the listing index and the matrix row differ.
+            j = BuscarFila(M, lstcodNomb.SelectedItem)
             lstcodNomb.Items.RemoveAt(Ind)
             LstDistrito.Items.RemoveAt(Ind)
             lstEstCiv.Items.RemoveAt(Ind)
@@ -325,6 +322,19 @@ Public Class FrmMatricula
         LstTurno.Items.Add(M(j, 9))
         LstObs.Items.Add(M(j, 11))
     End Sub
+
+    ''' <summary>
+    ''' The row of M whose column 0 holds the code of codNomb, a line that listar writes as
+    ''' code, " - ", name; 21 when no row does.
+    ''' </summary>
+    Shared Function BuscarFila(ByVal M(,) As String, ByVal codNomb As String) As Integer
+        Dim codigo As String = Split(codNomb, " - ")(0)
+        Dim j As Integer
+        For j = 0 To 20
+            If M(j, 0) = codigo Then Exit For
+        Next
+        Return j
+    End Function
 
 
     Private Sub btnbuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbuscar.Click
