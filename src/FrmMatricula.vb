@@ -29,10 +29,12 @@ Public Class FrmMatricula
             resp = InputBox("Ingrese el Distrito", "Sistema de Matricula - DradeTor")
             If resp <> "" Then
                 ' Inserting at Count - 1 keeps "Agregar ..." as the last entry. An empty or
-                ' cancelled answer adds nothing.
+                ' cancelled answer adds nothing and leaves no district selected.
                 cmbdis.Items.Insert(cmbdis.Items.Count - 1, resp)
                 cmbdis.Text = resp
 
+            Else
+                cmbdis.SelectedIndex = -1
             End If
         End If
 
@@ -96,6 +98,7 @@ Public Class FrmMatricula
     End Sub
 
     Private Sub btnD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnD.Click
+        If lstCurso.SelectedIndex = -1 Then Exit Sub
         LstLleva.Items.Add(lstCurso.SelectedItem)
         lstCurso.Items.Remove(lstCurso.SelectedItem)
     End Sub
@@ -128,6 +131,7 @@ Public Class FrmMatricula
     End Sub
 
     Private Sub BtnIz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnIz.Click
+        If LstLleva.SelectedIndex = -1 Then Exit Sub
         lstCurso.Items.Add(LstLleva.SelectedItem)
         LstLleva.Items.Remove(LstLleva.SelectedItem)
 
@@ -144,15 +148,17 @@ Public Class FrmMatricula
         CMDialog.Filter = "bmp(*.bmp)|*.bmp|jpg|*.jpg"
         CMDialog.ShowOpen()
         If CMDialog.FileName <> "" Then
-            ' ruta keeps its value after btnquitar and btnnuevo, and IngresarMatriz stores it as
-            ' the photo path.
+            ' btnquitar and btnnuevo clear ruta, and IngresarMatriz stores it as the photo path.
             ruta = CMDialog.FileName
+            If PICFoto.Image IsNot Nothing Then PICFoto.Image.Dispose()
             PICFoto.Image = Image.FromFile(ruta)
         End If
     End Sub
 
     Private Sub btnquitar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnquitar.Click
+        If PICFoto.Image IsNot Nothing Then PICFoto.Image.Dispose()
         PICFoto.Image = Nothing
+        ruta = ""
 
     End Sub
 
@@ -172,6 +178,11 @@ Public Class FrmMatricula
                 End If
                 j = j + 1
             Loop While j <= 20
+            ' With all 21 rows taken nothing was stored.
+            If j > 20 Then
+                MsgBox("No hay Espacio para mas Registros", 16)
+                Exit Sub
+            End If
             ' Val turns the text into a number, so "1" becomes 2, which is the code for the next
             ' record.
             txtcod.Text = Val(txtcod.Text) + 1
@@ -227,7 +238,9 @@ Public Class FrmMatricula
         lstCurso.Items.Clear()
         LstLleva.Items.Clear()
         RTBoxObs.Text = ""
+        If PICFoto.Image IsNot Nothing Then PICFoto.Image.Dispose()
         PICFoto.Image = Nothing
+        ruta = ""
         btnguardar.Enabled = True
         btnnuevo.Enabled = False
 
@@ -239,6 +252,8 @@ Public Class FrmMatricula
 
             ' After a deletion the listing index and the matrix row differ.
             j = BuscarFila(M, lstcodNomb.SelectedItem)
+            ' A row chosen with the keyboard raises no MouseDown, so Ind is read here.
+            Ind = lstcodNomb.SelectedIndex
             lstcodNomb.Items.RemoveAt(Ind)
             LstDistrito.Items.RemoveAt(Ind)
             lstEstCiv.Items.RemoveAt(Ind)

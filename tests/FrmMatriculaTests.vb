@@ -83,6 +83,7 @@ Public Class FrmMatriculaTests
         Responder("OK", "")
         frm.cmbdis.SelectedIndex = 7
         Assert.Equal(8, frm.cmbdis.Items.Count)
+        Assert.Equal(-1, frm.cmbdis.SelectedIndex)
     End Sub
 
     <Fact>
@@ -93,12 +94,16 @@ Public Class FrmMatriculaTests
         frm.lstCurso.SelectedIndex = 2
         frm.btnD.PerformClick()
         Assert.Equal({"Fisica II"}, frm.LstLleva.Items.Cast(Of String))
+        frm.btnD.PerformClick()
+        Assert.Equal(1, frm.LstLleva.Items.Count)
         frm.btnDAll.PerformClick()
         Assert.Empty(frm.lstCurso.Items)
         Assert.Equal(6, frm.LstLleva.Items.Count)
         frm.LstLleva.SelectedIndex = 0
         frm.BtnIz.PerformClick()
         Assert.Equal({"Fisica II"}, frm.lstCurso.Items.Cast(Of String))
+        frm.BtnIz.PerformClick()
+        Assert.Equal(1, frm.lstCurso.Items.Count)
         frm.BtnIzAll.PerformClick()
         Assert.Empty(frm.LstLleva.Items)
         Assert.Equal(6, frm.lstCurso.Items.Count)
@@ -113,6 +118,8 @@ Public Class FrmMatriculaTests
         Responder("Cancel")
         frm.btnagregar.PerformClick()
         Assert.Null(frm.PICFoto.Image)
+        Guardar("Ana")
+        Assert.Equal("Foto: ", Buscar(0).lstDatos.Items(12))
     End Sub
 
     <Fact>
@@ -155,6 +162,8 @@ Public Class FrmMatriculaTests
         Assert.Empty(frm.lstCurso.Items)
         Assert.Empty(frm.LstLleva.Items)
         Assert.Null(frm.PICFoto.Image)
+        Guardar("Ana")
+        Assert.Equal("Foto: ", Buscar(1).lstDatos.Items(12))
     End Sub
 
     <Fact>
@@ -174,6 +183,8 @@ Public Class FrmMatriculaTests
         For n As Integer = 1 To 21
             Guardar("Alumno " & n)
         Next
+        Guardar("Alumno 22")
+        Assert.Contains("No hay Espacio para mas Registros", Mensajes)
         Eliminar(0, "No")
         Assert.Equal(21, frm.lstcodNomb.Items.Count)
         Eliminar(0, "Yes")
@@ -187,6 +198,12 @@ Public Class FrmMatriculaTests
         ' Eva is listed last but sits in row 0: deleting the first line must free its own row.
         Eliminar(0, "Yes")
         Assert.Contains("Nombre: Eva", Buscar(19).lstDatos.Items.Cast(Of String))
+        ' A row picked with the keyboard raises no MouseDown.
+        ClicFila(frm.lstcodNomb, 0)
+        frm.lstcodNomb.SelectedIndex = 1
+        Responder("Yes")
+        frm.btneliminar.PerformClick()
+        Assert.Equal({"3 - Alumno 3", "5 - Alumno 5"}, frm.lstcodNomb.Items.Cast(Of String).Take(2))
     End Sub
 
     <Fact>
