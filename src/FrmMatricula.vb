@@ -164,7 +164,7 @@ Public Class FrmMatricula
 
     Private Sub btnguardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnguardar.Click
         If txtnomb.Text = "" Or txtdir.Text = "" Or txtemail.Text = "" Or txttel.Text = "" Or txtdni.Text = "" Or cmbdis.Text = "" Or cmbest.Text = "" Or cmbciclo.Text = "" Then
-            MsgBox("Falta Ingresar Datos al Formulario", 16)
+            MsgBox("Falta Ingresar Datos al Formulario", MsgBoxStyle.Critical)
         Else
             i = 0
             j = 0
@@ -180,13 +180,13 @@ Public Class FrmMatricula
             Loop While j <= 20
             ' With all 21 rows taken nothing was stored.
             If j > 20 Then
-                MsgBox("No hay Espacio para mas Registros", 16)
+                MsgBox("No hay Espacio para mas Registros", MsgBoxStyle.Critical)
                 Exit Sub
             End If
             ' Val turns the text into a number, so "1" becomes 2, which is the code for the next
             ' record.
             txtcod.Text = Val(txtcod.Text) + 1
-            MsgBox("Se ha Ingresado el Registro", 64)
+            MsgBox("Se ha Ingresado el Registro", MsgBoxStyle.Information)
             ' The data tabs stay locked until btnnuevo unlocks them, so a saved record is not
             ' edited and saved again.
             TabControl1.Controls(0).Enabled = False
@@ -247,8 +247,7 @@ Public Class FrmMatricula
     End Sub
 
     Private Sub btneliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneliminar.Click
-        ' Style 4 shows Yes/No buttons, and 6 is the Yes answer.
-        If MsgBox("Usted Desea Eliminar a: '" & lstcodNomb.SelectedItem & "' de la Lista seleccionada?", 4) = 6 Then
+        If MsgBox("Usted Desea Eliminar a: '" & lstcodNomb.SelectedItem & "' de la Lista seleccionada?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
             ' After a deletion the listing index and the matrix row differ.
             j = BuscarFila(M, lstcodNomb.SelectedItem)
